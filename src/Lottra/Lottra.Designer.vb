@@ -1,0 +1,87 @@
+Namespace Lottra
+Partial Class Lottra
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents textboxBall2 As System.Windows.Forms.TextBox
+    Friend WithEvents buttonExit As System.Windows.Forms.Button
+    Friend WithEvents buttonGenNums As System.Windows.Forms.Button
+    Friend WithEvents labelTitle As System.Windows.Forms.Label
+    Friend WithEvents comboboxYear As System.Windows.Forms.ComboBox
+    Friend WithEvents comboboxMonth As System.Windows.Forms.ComboBox
+    Friend WithEvents comboboxDay As System.Windows.Forms.ComboBox
+    Friend WithEvents labelBirthOrYear As System.Windows.Forms.Label
+    Friend WithEvents labelMonth As System.Windows.Forms.Label
+    Friend WithEvents labelDay As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents buttonSave As System.Windows.Forms.Button
+    Friend WithEvents buttonPrint As System.Windows.Forms.Button
+    Friend WithEvents checkboxPrintDates As System.Windows.Forms.CheckBox
+    Friend WithEvents groupPrint As System.Windows.Forms.GroupBox
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutBoxMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labelSimpleInstructions As System.Windows.Forms.Label
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Save4PrintingMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenuItemExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveForPrintingMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PageSetupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HelpMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents statusRegistration As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents RegMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents imagelistLottra As System.Windows.Forms.ImageList
+    Friend WithEvents labelRange1 As System.Windows.Forms.Label
+    Friend WithEvents labelRange2 As System.Windows.Forms.Label
+    Friend WithEvents labelRange3 As System.Windows.Forms.Label
+    Friend WithEvents labelRange4 As System.Windows.Forms.Label
+    Friend WithEvents labelRange5 As System.Windows.Forms.Label
+    Friend WithEvents labelRange6 As System.Windows.Forms.Label
+    Friend WithEvents labelRange7 As System.Windows.Forms.Label
+    Friend WithEvents labelRange8 As System.Windows.Forms.Label
+    Friend WithEvents labelRange9 As System.Windows.Forms.Label
+    Friend WithEvents labelRange10 As System.Windows.Forms.Label
+    Friend WithEvents buttonTest As System.Windows.Forms.Button
+    Friend WithEvents textboxTest As System.Windows.Forms.TextBox
+    Friend WithEvents textboxTest2 As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents buttonLottralogy As System.Windows.Forms.Button
+    Friend WithEvents labelSlash2 As System.Windows.Forms.Label
+    Friend WithEvents imagelistLottralogy As System.Windows.Forms.ImageList
+    Friend WithEvents labelSlash1 As System.Windows.Forms.Label
+    Friend WithEvents comboboxMode As System.Windows.Forms.ComboBox
+    Friend WithEvents labelMode As System.Windows.Forms.Label
+    Friend WithEvents buttonCZodiac As System.Windows.Forms.Button
+    Friend WithEvents imagelistCZodiac As System.Windows.Forms.ImageList
+    Friend WithEvents textboxLuckyNum As System.Windows.Forms.TextBox
+    Friend WithEvents labelLuckyNum As System.Windows.Forms.Label
+    Friend WithEvents labelGame As System.Windows.Forms.Label
+    Friend WithEvents checkboxSilentMode As System.Windows.Forms.CheckBox
+    Friend WithEvents UpdatesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents checkboxMultiplePicksPerDay As System.Windows.Forms.CheckBox
+    Friend WithEvents labelBallCover8 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ViewChangeLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents listviewLotteryType As System.Windows.Forms.ListView
+    Friend WithEvents HelpBalloonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labelInvisibleOrYear As System.Windows.Forms.Label
+    Friend WithEvents picboxBall1 As System.Windows.Forms.PictureBox
+    Friend WithEvents textboxBall1 As System.Windows.Forms.TextBox
+    Friend WithEvents picboxBall2 As System.Windows.Forms.PictureBox
+
+End Class
+End Namespace
