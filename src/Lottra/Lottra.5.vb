@@ -39,6 +39,81 @@ Partial Public Class Lottra
         ' This sub routine shifts all ten number display to the left 
         panelBallsWithLabels.Left = 12
     End Sub
+
+    Private Sub subShowBalls(ByVal int32FirstBall As Int32, ByVal int32LastBall As Int32, ByVal stringRange As String)
+        ' Shows balls int32FirstBall to int32LastBall (1 to 10) with their range labels, hides the rest
+        Dim picboxBalls() As PictureBox = {picboxBall1, picboxBall2, picboxBall3, picboxBall4, picboxBall5, _
+                                           picboxBall6, picboxBall7, picboxBall8, picboxBall9, picboxBall10}
+        Dim labelRanges() As Label = {labelRange1, labelRange2, labelRange3, labelRange4, labelRange5, _
+                                      labelRange6, labelRange7, labelRange8, labelRange9, labelRange10}
+        Dim int32Ball As Int32
+        For int32Ball = 1 To int32TotalNumOfBalls
+            Dim booShown As Boolean = int32Ball >= int32FirstBall And int32Ball <= int32LastBall
+            picboxBalls(int32Ball - 1).Visible = booShown
+            labelRanges(int32Ball - 1).Visible = booShown
+            If booShown Then labelRanges(int32Ball - 1).Text = stringRange
+        Next
+    End Sub
+
+    Private Sub subShow2Balls(ByVal stringRange As String)
+        subShowBalls(5, 6, stringRange)
+        subShiftBallsLeft()
+    End Sub
+
+    Private Sub subShow4Balls(ByVal stringRange As String)
+        subShowBalls(4, 7, stringRange)
+        subShiftBallsLeft()
+    End Sub
+
+    Private Sub subShow5Balls(ByVal stringRange As String)
+        subShowBalls(3, 7, stringRange)
+        subShiftBallsRight()
+    End Sub
+
+    Private Sub subShow6Balls(ByVal stringRange As String)
+        subShowBalls(3, 8, stringRange)
+        subShiftBallsLeft()
+    End Sub
+
+    Private Sub subShow7Balls(ByVal stringRange As String)
+        subShowBalls(2, 8, stringRange)
+        subShiftBallsRight()
+    End Sub
+
+    Private Sub subShow10Balls(ByVal stringRange As String)
+        subShowBalls(1, 10, stringRange)
+        subShiftBallsLeft()
+    End Sub
+
+    Private Sub subClearAllRangeLabels()
+        labelRange1.Text = ""
+        labelRange2.Text = ""
+        labelRange3.Text = ""
+        labelRange4.Text = ""
+        labelRange5.Text = ""
+        labelRange6.Text = ""
+        labelRange7.Text = ""
+        labelRange8.Text = ""
+        labelRange9.Text = ""
+        labelRange10.Text = ""
+    End Sub
+
+    Private Sub subDisplayLottra()
+        ' The resting display: six balls spelling L O T T R A, with no ranges
+        subShow6Balls("")
+        textboxBall3.Text = "L"
+        textboxBall4.Text = "O"
+        textboxBall5.Text = "T"
+        textboxBall6.Text = "T"
+        textboxBall7.Text = "R"
+        textboxBall8.Text = "A"
+        textboxBall3.ForeColor = Color.LimeGreen
+        textboxBall4.ForeColor = Color.LimeGreen
+        textboxBall5.ForeColor = Color.LimeGreen
+        textboxBall6.ForeColor = Color.LimeGreen
+        textboxBall7.ForeColor = Color.LimeGreen
+        textboxBall8.ForeColor = Color.LimeGreen
+    End Sub
     Private Sub subDisplayFirstSixLotteryNumbersInPairs()
         'Displays the first six randomly generated numbers to textboxBalls 3 through 8.
         'The numbers are in three pairs.  The first two numbers, then a delay and the second two numbers, a delay and the third two numbers.

@@ -34,7 +34,7 @@ Partial Class LottraSplash
         Me.labelVersion = New System.Windows.Forms.Label
         Me.labelCopyright = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
-        Me.SmoothProgBar = New Lottra.SmoothProgBar
+        Me.SmoothProgBar = New Global.Lottra.SmoothProgBar
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -123,6 +123,6 @@ Partial Class LottraSplash
     Friend WithEvents labelVersion As System.Windows.Forms.Label
     Friend WithEvents labelCopyright As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents SmoothProgBar As Lottra.SmoothProgBar
+    Friend WithEvents SmoothProgBar As Global.Lottra.SmoothProgBar
 End Class
 End Namespace
