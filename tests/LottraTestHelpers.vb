@@ -1,9 +1,42 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Starts Lottra's main form as the program does and reaches its private parts for the tests.
+''' Starts Lottra's main form as the program does, answers its dialogs and reaches its private
+''' parts for the tests.
 ''' </summary>
 Public Module LottraTestHelpers
+
+    Public Const stringLottraKey As String = "HKEY_CURRENT_USER\Software\ALRORIO Software\Lottra"
+    Public listDialogTexts As New List(Of String)
+    Private queueAnswers As New Queue(Of DialogResult)
+    Private timerDialogs As Timer
+
+    ' The tests run this program in a child process for what ends the process: Exit ends with End.
+    Public Function Main(ByVal stringArgs() As String) As Int32
+        Dim formLottra As Lottra.Lottra = funcStartLottra()
+        If stringArgs(0) = "exit" Then
+            formLottra.checkboxSilentMode.Checked = True
+            formLottra.checkboxMultiplePicksPerDay.Checked = True
+            formLottra.HelpBalloonToolStripMenuItem.PerformClick()
+            formLottra.Location = New Point(120, 140)
+            formLottra.buttonExit.PerformClick()
+            Return 1
+        End If
+        Console.WriteLine("{0} {1} {2} {3} {4}", formLottra.checkboxSilentMode.Checked, formLottra.checkboxMultiplePicksPerDay.Checked,
+                          formLottra.HelpBalloonToolStripMenuItem.Checked, formLottra.ToolTip1.Active, formLottra.Location)
+        Return 0
+    End Function
+
+    Public Sub subResetRegistry()
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\ALRORIO Software\Lottra", False)
+    End Sub
+
+    ' The trial start record as Lottra_Load writes it, for a trial begun int32DaysAgo days ago.
+    Public Function funcTrialStartRecord(ByVal int32DaysAgo As Int32) As String
+        Dim stringDays As String = (Date.Today.Subtract(New Date(1970, 1, 1)).Days - int32DaysAgo).ToString()
+        Dim stringHexR As String = StrReverse(Lottra.LottraModule.funcGetMd5Hash(stringDays).ToUpper())
+        Return stringHexR.Substring(16, 16) & stringDays & stringHexR.Substring(0, 16)
+    End Function
 
     Public Function funcStartLottra() As Lottra.Lottra
         Dim formLottra As New Lottra.Lottra()
@@ -22,9 +55,36 @@ Public Module LottraTestHelpers
         Assert.True(funcDone(), "Timed out waiting for the form.")
     End Sub
 
+    ' Closes the dialogs that open from now on with these answers, in turn, and keeps their texts.
+    Public Sub subAnswerDialogs(ByVal ParamArray resultAnswers() As DialogResult)
+        queueAnswers = New Queue(Of DialogResult)(resultAnswers)
+        listDialogTexts.Clear()
+        timerDialogs = New Timer With {.Interval = 200}
+        AddHandler timerDialogs.Tick, AddressOf subAnswerDialog
+        timerDialogs.Start()
+    End Sub
+
+    Private Sub subAnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
+        For Each formOpen As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If queueAnswers.Count > 0 AndAlso formOpen.Modal AndAlso formOpen.Visible AndAlso Not TypeOf formOpen Is Lottra.LottraSplash Then
+                Dim fieldMessage As FieldInfo = formOpen.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                listDialogTexts.Add(If(fieldMessage Is Nothing, formOpen.Text, CStr(fieldMessage.GetValue(formOpen))))
+                formOpen.DialogResult = queueAnswers.Dequeue()
+                Exit For
+            End If
+        Next
+        If queueAnswers.Count = 0 Then timerDialogs.Stop()
+    End Sub
+
     Public Function funcCallPrivate(ByVal formLottra As Lottra.Lottra, ByVal stringName As String, ByVal ParamArray objectArgs() As Object) As Object
         Return GetType(Lottra.Lottra).GetMethod(stringName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(formLottra, objectArgs)
     End Function
+
+    ' Picks a row of the lottery list as a click does.
+    Public Sub subPickLottery(ByVal formLottra As Lottra.Lottra, ByVal int32Index As Int32)
+        formLottra.listviewLotteryType.Items(int32Index).Selected = True
+        funcCallPrivate(formLottra, "listviewLotteryType_Click", formLottra.listviewLotteryType, EventArgs.Empty)
+    End Sub
 
     Public Function funcShownBalls(ByVal formLottra As Lottra.Lottra) As String
         ' The numbers of the balls that show, e.g. "3 4 5 6 7 8"

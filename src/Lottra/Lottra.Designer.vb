@@ -598,7 +598,7 @@ Partial Class Lottra
         'ColumnHeader
         '
         Me.ColumnHeader.Text = "Lottery"
-        Me.ColumnHeader.Width = 236
+        Me.ColumnHeader.Width = 200
         '
         'labelSimpleInstructions
         '
@@ -748,18 +748,21 @@ Partial Class Lottra
         '
         Me.imagelistLottralogy.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.imagelistLottralogy.ImageSize = New System.Drawing.Size(32, 32)
+        Me.imagelistLottralogy.Images.AddStrip(New System.Drawing.Bitmap(384, 32))
         Me.imagelistLottralogy.TransparentColor = System.Drawing.Color.Transparent
         '
         'imagelistCZodiac
         '
         Me.imagelistCZodiac.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.imagelistCZodiac.ImageSize = New System.Drawing.Size(32, 32)
+        Me.imagelistCZodiac.Images.AddStrip(New System.Drawing.Bitmap(384, 32))
         Me.imagelistCZodiac.TransparentColor = System.Drawing.Color.Transparent
         '
         'imagelistLottra
         '
         Me.imagelistLottra.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.imagelistLottra.ImageSize = New System.Drawing.Size(32, 32)
+        Me.imagelistLottra.Images.AddStrip(New System.Drawing.Bitmap(32, 32))
         Me.imagelistLottra.TransparentColor = System.Drawing.Color.Transparent
         '
         'checkboxSilentMode
@@ -881,8 +884,8 @@ Partial Class Lottra
         '
         'Lottra
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.Color.Honeydew
         Me.ClientSize = New System.Drawing.Size(740, 415)
         Me.Controls.Add(Me.MenuStrip1)
