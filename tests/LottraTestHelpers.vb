@@ -86,6 +86,21 @@ Public Module LottraTestHelpers
         funcCallPrivate(formLottra, "listviewLotteryType_Click", formLottra.listviewLotteryType, EventArgs.Empty)
     End Sub
 
+    ' The texts of the ten balls, 1 to 10, trimmed.
+    Public Function funcBallTexts(ByVal formLottra As Lottra.Lottra) As String()
+        Return Enumerable.Range(1, 10).Select(Function(int32Ball) formLottra.panelBallsWithLabels.Controls.Find("textboxBall" & int32Ball, True)(0).Text.Trim()).ToArray()
+    End Function
+
+    ' Picks a lottery and a special date, then presses Generate.
+    Public Function funcGenerate(ByVal formLottra As Lottra.Lottra, ByVal int32Index As Int32) As String()
+        subPickLottery(formLottra, int32Index)
+        formLottra.comboboxYear.SelectedItem = "2024"
+        formLottra.comboboxMonth.SelectedItem = " 7"
+        formLottra.comboboxDay.SelectedItem = " 4"
+        formLottra.buttonGenNums.PerformClick()
+        Return funcBallTexts(formLottra)
+    End Function
+
     Public Function funcShownBalls(ByVal formLottra As Lottra.Lottra) As String
         ' The numbers of the balls that show, e.g. "3 4 5 6 7 8"
         Dim listShown As New List(Of String)
