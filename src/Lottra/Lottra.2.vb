@@ -217,7 +217,7 @@ Partial Public Class Lottra
     ''' save settings, then close and end the application. Only the first prompt can cancel the
     ''' exit.
     ''' </summary>
-    Private Sub buttonExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonExit.Click
+    Private Sub buttonExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonExit.Click, FileMenuItemExit.Click
         Dim stringTitle As String
         Dim stringMessage As String
         Dim stringSavedText As String
