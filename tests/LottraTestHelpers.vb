@@ -8,12 +8,23 @@ Public Module LottraTestHelpers
 
     Public Const stringLottraKey As String = "HKEY_CURRENT_USER\Software\ALRORIO Software\Lottra"
     Public listDialogTexts As New List(Of String)
+    Public listDialogForms As New List(Of Form)
     Private queueAnswers As New Queue(Of DialogResult)
     Private timerDialogs As Timer
 
-    ' The tests run this program in a child process for what ends the process: Exit ends with End.
+    ' The tests run this program in a child process for what ends the process with End: Exit, and
+    ' the update's download and start of the setup file.
     Public Function Main(ByVal stringArgs() As String) As Int32
+        If stringArgs(0) = "update" Then
+            Lottra.LottraModule.stringLottraVersionInfoURL = stringArgs(1) & "/lottraversioninfo.txt"
+            Lottra.LottraModule.stringLottraSetupURL = stringArgs(1) & "/downloads_02/lottrasetup.exe"
+        End If
         Dim formLottra As Lottra.Lottra = funcStartLottra()
+        If stringArgs(0) = "update" Then
+            subAnswerDialogs(DialogResult.Yes, DialogResult.OK)
+            formLottra.UpdatesMenuItem.PerformClick()
+            Return 0
+        End If
         If stringArgs(0) = "exit" Then
             formLottra.checkboxSilentMode.Checked = True
             formLottra.checkboxMultiplePicksPerDay.Checked = True
@@ -38,6 +49,19 @@ Public Module LottraTestHelpers
         Return stringHexR.Substring(16, 16) & stringDays & stringHexR.Substring(0, 16)
     End Function
 
+    ' Runs this test program in a child process with these arguments, and returns its output.
+    Public Function funcRunChild(ByVal stringArguments As String) As String
+        Dim infoStart As New ProcessStartInfo("mono", """" & New Uri(GetType(LottraTestHelpers).Assembly.CodeBase).LocalPath & """ " & stringArguments)
+        infoStart.UseShellExecute = False
+        infoStart.RedirectStandardOutput = True
+        Using processChild As Process = Process.Start(infoStart)
+            Dim stringOutput As String = processChild.StandardOutput.ReadToEnd()
+            processChild.WaitForExit()
+            Assert.Equal(0, processChild.ExitCode)
+            Return stringOutput.Trim()
+        End Using
+    End Function
+
     Public Function funcStartLottra() As Lottra.Lottra
         Dim formLottra As New Lottra.Lottra()
         formLottra.Show()
@@ -59,6 +83,7 @@ Public Module LottraTestHelpers
     Public Sub subAnswerDialogs(ByVal ParamArray resultAnswers() As DialogResult)
         queueAnswers = New Queue(Of DialogResult)(resultAnswers)
         listDialogTexts.Clear()
+        listDialogForms.Clear()
         timerDialogs = New Timer With {.Interval = 200}
         AddHandler timerDialogs.Tick, AddressOf subAnswerDialog
         timerDialogs.Start()
@@ -69,6 +94,7 @@ Public Module LottraTestHelpers
             If queueAnswers.Count > 0 AndAlso formOpen.Modal AndAlso formOpen.Visible AndAlso Not TypeOf formOpen Is Lottra.LottraSplash Then
                 Dim fieldMessage As FieldInfo = formOpen.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 listDialogTexts.Add(If(fieldMessage Is Nothing, formOpen.Text, CStr(fieldMessage.GetValue(formOpen))))
+                listDialogForms.Add(formOpen)
                 formOpen.DialogResult = queueAnswers.Dequeue()
                 Exit For
             End If

@@ -83,14 +83,8 @@ Public Class StartupTests
 
     <Fact>
     Public Sub OptionsSavedByExit_ComeBackAtTheNextStart()
-        Dim stringTests As String = New Uri(GetType(StartupTests).Assembly.CodeBase).LocalPath
-        Dim processExit As Process = Process.Start(New ProcessStartInfo("mono", """" & stringTests & """ exit") With {.UseShellExecute = False})
-        processExit.WaitForExit()
-        Assert.Equal(0, processExit.ExitCode)
-        Dim processShow As Process = Process.Start(New ProcessStartInfo("mono", """" & stringTests & """ show") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim stringShown As String = processShow.StandardOutput.ReadToEnd()
-        processShow.WaitForExit()
-        Assert.Equal("True True False False {X=120,Y=140}", stringShown.Trim())
+        funcRunChild("exit")
+        Assert.Equal("True True False False {X=120,Y=140}", funcRunChild("show"))
     End Sub
 
     <Fact>

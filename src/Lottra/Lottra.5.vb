@@ -454,6 +454,10 @@ Partial Public Class Lottra
         HelpRichTextBox.ShowDialog()
     End Sub
 
+    Private Sub AboutBoxMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBoxMenuItem.Click
+        LottraAbout.ShowDialog()
+    End Sub
+
     Private Sub RegMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegMenuItem.Click
         LottraReg.ShowDialog()
     End Sub

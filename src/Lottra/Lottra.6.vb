@@ -293,6 +293,11 @@ Partial Public Class Lottra
         buttonSave.Enabled = False
     End Sub
 
+    Private Sub buttonTest_Click(ByVal sender As Object, ByVal e As EventArgs) Handles buttonTest.Click
+        textboxTest2.Text = Environment.MachineName
+        textboxTest.Text = Environment.MachineName.Length.ToString
+    End Sub
+
     Private Sub subLoadLotteryTypeArray()
         ' One row per game, in the order of the game index fields (0 to 175), so that a row's Index
         ' is its game's index.

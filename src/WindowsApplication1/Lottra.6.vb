@@ -292,11 +292,6 @@ Partial Public Class Lottra
 
     End Function
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        textboxTest2.Text = Environment.MachineName
-        textboxTest.Text = Environment.MachineName.Length.ToString
-    End Sub
-
     Private Sub Lottra_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
 
         If Me.WindowState = FormWindowState.Minimized Then
