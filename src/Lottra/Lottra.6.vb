@@ -349,7 +349,6 @@ Partial Public Class Lottra
             "Ukraine Second of Luck", "Ukraine Super Loto", "Zambia Lotto", "Europe Euro Jackpot", _
             "Europe Euromillions", "Scandinavia Viking Lotto"}
         listviewLotteryType.BeginUpdate()
-        listviewLotteryType.Items.Clear()
         For Each stringName As String In stringLotteryNames
             listviewLotteryType.Items.Add(stringName)
         Next
