@@ -35,4 +35,44 @@ Public Class MainFormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ModeBox_ShowsEachModesControls_AndTheSignsFollowYearAndButton()
+        Dim formLottra As Lottra.Lottra = funcStartLottra()
+        Try
+            formLottra.comboboxMode.SelectedItem = "Lottralogy"
+            Assert.True(formLottra.buttonLottralogy.Visible)
+            Assert.False(formLottra.comboboxYear.Visible OrElse formLottra.buttonCZodiac.Visible OrElse formLottra.textboxLuckyNum.Visible)
+            Assert.Equal("Aries", formLottra.buttonLottralogy.Text)
+            formLottra.buttonLottralogy.PerformClick()
+            Assert.Equal("Taurus", formLottra.buttonLottralogy.Text)
+
+            formLottra.comboboxMode.SelectedItem = "Chi Zodiac"
+            Assert.True(formLottra.buttonCZodiac.Visible AndAlso formLottra.comboboxYear.Visible AndAlso formLottra.labelInvisibleOrYear.Visible)
+            Assert.False(formLottra.comboboxMonth.Visible OrElse formLottra.buttonLottralogy.Visible)
+            Assert.Equal("Birth", formLottra.labelBirthOrYear.Text)
+            For Each controlBeside As Control In {formLottra.comboboxYear, formLottra.labelBirthOrYear, formLottra.labelInvisibleOrYear}
+                Assert.False(formLottra.buttonCZodiac.Bounds.IntersectsWith(controlBeside.Bounds), controlBeside.Name & " is under the button")
+            Next
+            formLottra.comboboxYear.SelectedItem = "1990"
+            Assert.EndsWith("Horse", formLottra.buttonCZodiac.Text)
+
+            formLottra.comboboxMode.SelectedItem = "Lucky Num"
+            Assert.True(formLottra.textboxLuckyNum.Visible)
+            Assert.False(formLottra.comboboxYear.Visible OrElse formLottra.buttonCZodiac.Visible)
+            Dim methodKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each charKey As Char In "a7"
+                Dim argsKey As New KeyPressEventArgs(charKey)
+                methodKeyPress.Invoke(formLottra.textboxLuckyNum, {argsKey})
+                Assert.Equal(charKey = "a"c, argsKey.Handled)
+            Next
+
+            formLottra.comboboxMode.SelectedItem = "Spec. Date"
+            Assert.True(formLottra.comboboxMonth.Visible AndAlso formLottra.comboboxDay.Visible AndAlso formLottra.comboboxYear.Visible)
+            Assert.False(formLottra.buttonCZodiac.Visible OrElse formLottra.textboxLuckyNum.Visible)
+            Assert.Equal("Year", formLottra.labelBirthOrYear.Text)
+        Finally
+            formLottra.Close()
+        End Try
+    End Sub
+
 End Class

@@ -738,7 +738,7 @@ Partial Class Lottra
         Me.buttonCZodiac.ImageList = Me.imagelistCZodiac
         Me.buttonCZodiac.Location = New System.Drawing.Point(290, 224)
         Me.buttonCZodiac.Name = "buttonCZodiac"
-        Me.buttonCZodiac.Size = New System.Drawing.Size(170, 64)
+        Me.buttonCZodiac.Size = New System.Drawing.Size(105, 64)
         Me.buttonCZodiac.TabIndex = 20
         Me.buttonCZodiac.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.buttonCZodiac.UseVisualStyleBackColor = True
