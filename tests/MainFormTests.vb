@@ -59,10 +59,9 @@ Public Class MainFormTests
             formLottra.comboboxMode.SelectedItem = "Lucky Num"
             Assert.True(formLottra.textboxLuckyNum.Visible)
             Assert.False(formLottra.comboboxYear.Visible OrElse formLottra.buttonCZodiac.Visible)
-            Dim methodKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             For Each charKey As Char In "a7"
                 Dim argsKey As New KeyPressEventArgs(charKey)
-                methodKeyPress.Invoke(formLottra.textboxLuckyNum, {argsKey})
+                funcCallPrivate(formLottra, "textboxLuckyNum_KeyPress", formLottra.textboxLuckyNum, argsKey)
                 Assert.Equal(charKey = "a"c, argsKey.Handled)
             Next
 
