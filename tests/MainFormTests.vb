@@ -64,6 +64,12 @@ Public Class MainFormTests
                 funcCallPrivate(formLottra, "textboxLuckyNum_KeyPress", formLottra.textboxLuckyNum, argsKey)
                 Assert.Equal(charKey = "a"c, argsKey.Handled)
             Next
+            ' Pasted letters, or more digits than fit, go back to the last number
+            For Each stringPasted As String In {"12", "12abc", "9999999999"}
+                formLottra.textboxLuckyNum.Text = stringPasted
+                Assert.Equal("12", formLottra.textboxLuckyNum.Text)
+                Assert.Equal(12, formLottra.int32LuckyNum)
+            Next
 
             formLottra.comboboxMode.SelectedItem = "Spec. Date"
             Assert.True(formLottra.comboboxMonth.Visible AndAlso formLottra.comboboxDay.Visible AndAlso formLottra.comboboxYear.Visible)

@@ -90,13 +90,24 @@ Public Class StartupTests
     <Fact>
     Public Sub ClickingALotteryRow_ShowsItsTitleAndRanges()
         Dim formLottra As Lottra.Lottra = funcStartLottra()
-        subPickLottery(formLottra, 89)
-        Assert.Equal("Powerball (Multi-state)", formLottra.labelTitle.Text)
-        Assert.Equal("3 4 5 6 7 8", funcShownBalls(formLottra))
-        Assert.Equal("69 69 69 69 69 26", String.Join(" ", {formLottra.labelRange3, formLottra.labelRange4, formLottra.labelRange5, formLottra.labelRange6,
-                                                             formLottra.labelRange7, formLottra.labelRange8}.Select(Function(labelRange) labelRange.Text)))
+        ' Five numbers and a bonus on ball 8, then six and a bonus on balls 2 to 8
+        For Each objectCase As Object() In {New Object() {89, "Powerball (Multi-state)", "3 4 5 6 7 8", "69 69 69 69 69 26"},
+                                            New Object() {154, "South Africa Powerball", "3 4 5 6 7 8", "45 45 45 45 45 20"},
+                                            New Object() {168, "U. K. Thunderball", "3 4 5 6 7 8", "39 39 39 39 39 14"},
+                                            New Object() {125, "Israel New Lotto", "2 3 4 5 6 7 8", "37 37 37 37 37 37 7"}}
+            subPickLottery(formLottra, CInt(objectCase(0)))
+            Assert.Equal(objectCase(1), formLottra.labelTitle.Text)
+            Dim stringShown As String = funcShownBalls(formLottra)
+            Assert.Equal(objectCase(2), stringShown)
+            Assert.Equal(objectCase(3), String.Join(" ", stringShown.Split(" "c).Select(Function(stringBall) formLottra.panelBallsWithLabels.Controls("labelRange" & stringBall).Text)))
+        Next
         Assert.True(formLottra.buttonGenNums.Enabled)
         Assert.False(formLottra.labelSimpleInstructions.Visible)
+        ' A click that leaves no row selected keeps the last game
+        formLottra.listviewLotteryType.SelectedItems.Clear()
+        funcCallPrivate(formLottra, "listviewLotteryType_Click", formLottra.listviewLotteryType, EventArgs.Empty)
+        Assert.Equal("Israel New Lotto", formLottra.labelTitle.Text)
+        Assert.True(formLottra.buttonGenNums.Enabled)
     End Sub
 
 End Class

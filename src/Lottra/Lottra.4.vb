@@ -11,8 +11,8 @@ Partial Public Class Lottra
         ' The clicked item's position in the list is what every Case below is compared against.
         ' Each int32_ constant must therefore equal the position of its game in
         ' listviewLotteryType. Inserting, removing or reordering list items moves every later game
-        ' onto another game's settings.
-        int32LottoType = listviewLotteryType.SelectedItems(0).Index
+        ' onto another game's settings. A click that leaves no item selected keeps the last game.
+        If listviewLotteryType.SelectedIndices.Count > 0 Then int32LottoType = listviewLotteryType.SelectedItems(0).Index
         ' Both clears run before the Select. Any range text a case writes below, such as "SUM" on
         ' labelRange7, is therefore written after the clear and is what stays on screen.
         subClearAllLotteryNumbers()
@@ -795,7 +795,7 @@ Partial Public Class Lottra
                     textboxBall7.ForeColor = Color.LightSteelBlue
                     textboxBall8.ForeColor = Color.Gold
                     subShow6Balls(int32LargestOf5.ToString)
-                    labelRange6.Text = int32LargestOf1.ToString
+                    labelRange8.Text = int32LargestOf1.ToString
 
                 Case Is = int32_CAU_Powerball
                     stringLotteryDisplayedName = "Australia Powerball"
@@ -1313,8 +1313,8 @@ Partial Public Class Lottra
                     textboxBall5.ForeColor = Color.Gold
                     textboxBall6.ForeColor = Color.Gold
                     textboxBall7.ForeColor = Color.Gold
-                    textboxBall6.ForeColor = Color.Gold
-                    textboxBall7.ForeColor = Color.Gold
+                    textboxBall3.ForeColor = Color.Gold
+                    textboxBall4.ForeColor = Color.Gold
                     subShow5Balls(int32LargestOf5.ToString)
 
                 Case Is = int32_WA_Hit5
@@ -1919,7 +1919,7 @@ Partial Public Class Lottra
                     textboxBall7.ForeColor = Color.Fuchsia
                     textboxBall8.ForeColor = Color.Red
                     subShow6Balls(int32LargestOf5.ToString)
-                    labelRange6.Text = int32LargestOf1.ToString
+                    labelRange8.Text = int32LargestOf1.ToString
 
                 ' Five numbers with largest 47 and one with largest 19 in box 8.
                 Case Is = int32HotLotto
@@ -2028,11 +2028,11 @@ Partial Public Class Lottra
                     textboxBall7.Enabled = True
                     textboxBall8.ForeColor = Color.SlateBlue
 
-                    ' Melate gives subShow6Balls the main range "56", then writes labelRange2 and
+                    ' Melate gives subShow7Balls the main range "56", then writes labelRange2 and
                     ' labelRange8 after the call. Boxes 2 and 8 therefore end up labelled 56
                     ' whatever the call wrote there. Main and bonus share the largest value 56 but
                     ' are kept in separate fields, so either can change alone.
-                    subShow6Balls(int32LargestOf6.ToString)
+                    subShow7Balls(int32LargestOf6.ToString)
                     labelRange2.Text = int32LargestOf6.ToString
                     labelRange8.Text = int32LargestOf1.ToString
 
@@ -2054,9 +2054,9 @@ Partial Public Class Lottra
                     textboxBall8.ForeColor = Color.Gold
 
                     ' Same layout as Melate, with 90 for both the six numbers and the SuperStar.
-                    ' labelRange2 and labelRange8 are written after subShow6Balls, so both read
+                    ' labelRange2 and labelRange8 are written after subShow7Balls, so both read
                     ' 90.
-                    subShow6Balls(int32LargestOf6.ToString)
+                    subShow7Balls(int32LargestOf6.ToString)
                     labelRange2.Text = int32LargestOf6.ToString
                     labelRange8.Text = int32LargestOf1.ToString
 
@@ -2076,7 +2076,7 @@ Partial Public Class Lottra
                     textboxBall8.ForeColor = Color.DodgerBlue
                     ' Six numbers with largest 37 and a strong number with largest 7 in box 8.
                     ' Written after the call, labelRange2 reads 37 and labelRange8 reads 7.
-                    subShow6Balls(int32LargestOf6.ToString)
+                    subShow7Balls(int32LargestOf6.ToString)
                     labelRange2.Text = int32LargestOf6.ToString
                     labelRange8.Text = int32LargestOf1.ToString
                 Case Is = int32_CNZ_Powerball
@@ -2216,7 +2216,7 @@ Partial Public Class Lottra
                     textboxBall7.ForeColor = Color.DeepPink
                     textboxBall8.ForeColor = Color.DeepPink
                     textboxBall7.Enabled = True
-                    textboxBall8.ForeColor = Color.DeepPink
+                    textboxBall2.ForeColor = Color.DeepPink
 
                     subShow7Balls(int32LargestOf7.ToString)
 
@@ -2331,7 +2331,7 @@ Partial Public Class Lottra
                     textboxBall6.ForeColor = Color.Red
                     textboxBall7.ForeColor = Color.Red
                     textboxBall8.ForeColor = Color.Red
-                    textboxBall8.ForeColor = Color.Red
+                    textboxBall2.ForeColor = Color.Red
                     subShow7Balls(int32LargestOf7.ToString)
 
                 Case Is = int32_CSE_Lotto
@@ -2345,7 +2345,7 @@ Partial Public Class Lottra
                     textboxBall6.ForeColor = Color.Gold
                     textboxBall7.ForeColor = Color.Gold
                     textboxBall8.ForeColor = Color.Gold
-                    textboxBall8.ForeColor = Color.Gold
+                    textboxBall2.ForeColor = Color.Gold
                     subShow7Balls(int32LargestOf7.ToString)
 
                 ' Seven numbers with largest 39 on boxes 2–8.

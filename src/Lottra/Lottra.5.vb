@@ -303,8 +303,11 @@ Partial Public Class Lottra
 
     Private Sub textboxLuckyNum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textboxLuckyNum.TextChanged
         ' This sub sets the number stored in textboxLuckyNum to int32LuckyNum
+        Dim int32Typed As Int32
         If textboxLuckyNum.Text.Length > 0 Then
-            int32LuckyNum = CInt(textboxLuckyNum.Text)
+            ' Pasted text that is no number, or more digits than an Int32 holds, is refused as the
+            ' key filter refuses a letter: the box goes back to the last number.
+            If Int32.TryParse(textboxLuckyNum.Text, int32Typed) Then int32LuckyNum = int32Typed Else textboxLuckyNum.Text = int32LuckyNum.ToString
         Else
             int32LuckyNum = 0
         End If
@@ -425,13 +428,14 @@ Partial Public Class Lottra
     Public Function getCPU_ID() As String
         ' This function grabs the CPU info and returns it to the procedure that called.
         Dim CPUinfo As String = String.Empty
-        Dim searcher As New ManagementClass("Win32_Processor")
-        Dim queryCollection As ManagementObjectCollection = searcher.GetInstances
-        For Each mobject As ManagementObject In queryCollection
-            If CPUinfo = String.Empty Then
-                CPUinfo = mobject.Properties("ProcessorId").Value.ToString
-            End If
-        Next
+        Using searcher As New ManagementClass("Win32_Processor"), queryCollection As ManagementObjectCollection = searcher.GetInstances
+            For Each mobject As ManagementObject In queryCollection
+                If CPUinfo = String.Empty Then
+                    CPUinfo = mobject.Properties("ProcessorId").Value.ToString
+                End If
+                mobject.Dispose()
+            Next
+        End Using
         Return CPUinfo
     End Function
 

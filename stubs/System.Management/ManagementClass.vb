@@ -2,7 +2,8 @@
 ' System.Management throws NotImplementedException. It holds only what Lottra's getCPU_ID calls.
 ' For "Win32_Processor" it yields one processor whose ProcessorId is 16 upper-case hex digits
 ' computed from this machine's processor identity lines in /proc/cpuinfo, so one machine always
-' gives the same ID. Any other WMI class has no instances here.
+' gives the same ID. Any other WMI class has no instances here. Nothing here holds a handle, so
+' Dispose has nothing to release.
 Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Text
@@ -10,6 +11,8 @@ Imports System.Text
 Namespace System.Management
 
 Public Class ManagementClass
+    Inherits ManagementObject
+
     Private ReadOnly stringClassName As String
 
     Public Sub New(ByVal stringPath As String)
@@ -46,14 +49,23 @@ End Class
 
 Public Class ManagementObjectCollection
     Inherits ObjectModel.ReadOnlyCollection(Of ManagementObject)
+    Implements IDisposable
 
     Friend Sub New(ByVal listObjects As IList(Of ManagementObject))
         MyBase.New(listObjects)
     End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class
 
 Public Class ManagementObject
+    Implements IDisposable
+
     Public ReadOnly Property Properties As New PropertyDataCollection()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class
 
 Public Class PropertyDataCollection
