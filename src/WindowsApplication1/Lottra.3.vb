@@ -533,9 +533,9 @@ Partial Public Class Lottra
 
       Case int32_CUA_SecondOfLuck                               'there are six numbers (hours & minutes) in this lottery
         ReDim int32LottoArray(5)
-        int32LottoArray(0) = objRnd.Next(1, 23 + 1) - 1              '1st number is the hours so the largest number is 23 (due to 24 hrs/day)
-        int32LottoArray(2) = objRnd.Next(1, 59 + 1) - 1              'Minute digits can only go as high as 59 min - for each of the 3 numbers
-        int32LottoArray(4) = objRnd.Next(1, 59 + 1) - 1
+        int32LottoArray(0) = objRnd.Next(1, 24 + 1) - 1              '1st number is the hours so the largest number is 23 (due to 24 hrs/day)
+        int32LottoArray(2) = objRnd.Next(1, 60 + 1) - 1              'Minute digits can only go as high as 59 min - for each of the 3 numbers
+        int32LottoArray(4) = objRnd.Next(1, 60 + 1) - 1
 
         'Since the three "number pairs" are seconds (min/sec) minutes (min/sec) hours (min/sec), if a seconds number is single digit, 
         'we need to add the 0 to the front of the digit

@@ -16,8 +16,8 @@ Partial Public Class Lottra
         ' The row index is compared below against the int32 game constants, so the row order of
         ' listviewLotteryType and the values of those constants must stay in step. If a row is
         ' inserted or moved without renumbering the constants, a click sets up a different game
-        ' from the one the user picked.
-        int32LottoType = listviewLotteryType.SelectedItems(0).Index
+        ' from the one the user picked. A click that leaves no row selected keeps the last game.
+        If listviewLotteryType.SelectedIndices.Count > 0 Then int32LottoType = listviewLotteryType.SelectedItems(0).Index
         ' Clearing runs before the new layout is applied, so numbers from the previous game are
         ' not left on screen next to the new game's maxima.
         subClearAllLotteryNumbers()

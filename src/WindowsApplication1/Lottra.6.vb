@@ -96,10 +96,10 @@ Partial Public Class Lottra
         Dim stringCurrentDir As String = ""
 
         Try
-            Dim stringCurrentDir2 As String = Directory.GetCurrentDirectory
+            Dim stringCurrentDir2 As String = Application.StartupPath
             stringCurrentDir = stringCurrentDir2.ToString
         Catch ex As Exception
-            MessageBox.Show("Error obtaining the current direcory:  ", ex.ToString)
+            MessageBox.Show("Error obtaining the current direcory:  " & ex.ToString)
             MessageBox.Show("Help file will not be available.")
         End Try
 
@@ -150,8 +150,11 @@ Partial Public Class Lottra
     End Sub
 
     Private Sub textboxLuckyNum_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles textboxLuckyNum.TextChanged
+        Dim int32Typed As Int32
         If textboxLuckyNum.Text.Length > 0 Then
-            int32LuckyNum = CInt(textboxLuckyNum.Text)
+            ' Pasted text that is no number, or more digits than an Int32 holds, is refused as the
+            ' key filter refuses a letter: the box goes back to the last number.
+            If Int32.TryParse(textboxLuckyNum.Text, int32Typed) Then int32LuckyNum = int32Typed Else textboxLuckyNum.Text = int32LuckyNum.ToString
         Else
             int32LuckyNum = 0
         End If
@@ -280,13 +283,14 @@ Partial Public Class Lottra
 
         Dim CPU_Id As String = String.Empty
 
-        Dim moClass As ManagementClass = New ManagementClass("Win32_Processor")
-        Dim moCollection As ManagementObjectCollection = moClass.GetInstances()
-        For Each mo As ManagementObject In moCollection
-            If CPU_Id = String.Empty Then
-                CPU_Id = mo.Properties("ProcessorId").Value.ToString()
-            End If
-        Next
+        Using moClass As ManagementClass = New ManagementClass("Win32_Processor"), moCollection As ManagementObjectCollection = moClass.GetInstances()
+            For Each mo As ManagementObject In moCollection
+                If CPU_Id = String.Empty Then
+                    CPU_Id = mo.Properties("ProcessorId").Value.ToString()
+                End If
+                mo.Dispose()
+            Next
+        End Using
 
         Return CPU_Id
 
