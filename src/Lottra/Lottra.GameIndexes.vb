@@ -190,8 +190,8 @@ Partial Public Class Lottra
     ''' <summary>
     ''' A VB array bound is the upper index, so each of these arrays has 13 slots, indexed 0 to 12.
     ''' </summary>
-    Public int32LottralogyNameArray(12) As String
-    Public int32CZodiacNameArray(12) As String
+    Public stringLottralogyNameArray(12) As String
+    Public stringCZodiacNameArray(12) As String
     Public stringCurrentMode As String = "Special Date"
     ''' <summary>
     ''' The two line breaks put "Year" and "of the" on separate lines. A name appended to this

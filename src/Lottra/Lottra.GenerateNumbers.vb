@@ -15,15 +15,15 @@ Partial Public Class Lottra
     Private Sub buttonGenNums_Click(ByVal sender As System.Object, _
                     ByVal e As System.EventArgs) Handles buttonGenNums.Click
 
-        Dim dateStart As DateTime, tspRestultOfTwoDates As TimeSpan
-        Dim int32TimeDifInSeconds As Int32
+        Dim dateStart As DateTime, tspResultOfTwoDates As TimeSpan
+        Dim int32TimeDifInDays As Int32
         Dim int32DayOfYear As Int32
         Dim int32DateCPmil As Int32
         Dim int32CPUMod300Random As Int32 = 0, int32Temp As Int32
         Dim int32StartingSeed As Int32
         Dim int32FinalSeed As Int32
         Dim randomNumberGenerator As Random
-        Dim int32ValueOfTwoStringCharacters As Int32
+        Dim int32TwoDigitValue As Int32
         Dim stringTempDate As String
 
         Dim strCPU_ID As String = ""
@@ -89,13 +89,13 @@ Partial Public Class Lottra
 
         '*****************************************************************************************************
         '**  Step 3)
-        '**  Working With TimeDifInSeconds
+        '**  Working With TimeDifInDays
         'Take the difference in days between January 1, 1900 and the current day.
         dateStart = New DateTime(599265216000000000)   '   January 1, 1900
-        ' Both dates fall at midnight, so TotalDays is a whole number. int32TimeDifInSeconds
-        ' therefore holds whole days since the start date, not seconds.
-        tspRestultOfTwoDates = DateTime.Today - dateStart
-        int32TimeDifInSeconds = CType(tspRestultOfTwoDates.TotalDays, Int32)
+        ' Both dates fall at midnight, so TotalDays is a whole number. int32TimeDifInDays
+        ' therefore holds whole days since the start date.
+        tspResultOfTwoDates = DateTime.Today - dateStart
+        int32TimeDifInDays = CType(tspResultOfTwoDates.TotalDays, Int32)
 
         ' The special date mode replaces the rules for true randomness with a deterministic 
         ' result.  That is to say a particular date will always produces the exact same set of numbers 
@@ -143,10 +143,10 @@ Partial Public Class Lottra
                 ' 45,000) * 1000 + 137 = 345,000,137. The product must stay below Int32.MaxValue
                 ' (2,147,483,647). With a day count near 45,000, the largest selector that fits is
                 ' 20.
-                int32FinalSeed = (((int32LottralogySignSelector + 1) * 100000) + int32TimeDifInSeconds) * 1000 + int32StartingSeed Mod 1000
+                int32FinalSeed = (((int32LottralogySignSelector + 1) * 100000) + int32TimeDifInDays) * 1000 + int32StartingSeed Mod 1000
                 ' The selector is also an index into the name array and must lie within its
                 ' bounds.
-                stringCol2SavedAtGenTime = int32LottralogyNameArray(int32LottralogySignSelector).Trim + "  -"
+                stringCol2SavedAtGenTime = stringLottralogyNameArray(int32LottralogySignSelector).Trim + "  -"
 
             Case "Spec. Date"
                 ' Spec. Date uses no day count. The same chosen date, game and machine therefore
@@ -162,8 +162,8 @@ Partial Public Class Lottra
             Case "Chi Zodiac"
                 ' This is the same layout as Lottralogy with the Chinese zodiac selector, and the
                 ' same limit on the selector applies.
-                int32FinalSeed = ((int32CZodiacSignSelector + 1) * 100000 + int32TimeDifInSeconds) * 1000 + int32StartingSeed Mod 1000
-                stringCol2SavedAtGenTime = int32CZodiacNameArray(int32CZodiacSignSelector).Trim + " " _
+                int32FinalSeed = ((int32CZodiacSignSelector + 1) * 100000 + int32TimeDifInDays) * 1000 + int32StartingSeed Mod 1000
+                stringCol2SavedAtGenTime = stringCZodiacNameArray(int32CZodiacSignSelector).Trim + " " _
                         & comboboxYear.SelectedItem.ToString + "  -"
 
             Case "Lucky Num"
@@ -176,7 +176,7 @@ Partial Public Class Lottra
                 ' 1000 rather than multiplied into the higher digits. Example: lucky number 7,
                 ' 45,000 days and starting seed 50,137 give 700,000,000 + 45,000,000 + 137 =
                 ' 745,000,137.
-                int32FinalSeed = CType((stringLuckyNum), Int32) + int32TimeDifInSeconds * 1000 + int32StartingSeed Mod 1000
+                int32FinalSeed = CType((stringLuckyNum), Int32) + int32TimeDifInDays * 1000 + int32StartingSeed Mod 1000
                 stringCol2SavedAtGenTime = "LN=" & int32LuckyNum & "  -"
         End Select
 
@@ -189,7 +189,7 @@ Partial Public Class Lottra
         '  Generate Random Numbers
         '-----------------------------------------------------------------
 
-        Dim int32A_Ball5 As Int32
+        Dim int32Slot As Int32
 
         '(Is re-created each time, so the same seed gives the same set of numbers)
         randomNumberGenerator = New Random(int32FinalSeed)
@@ -326,11 +326,11 @@ Partial Public Class Lottra
                 ' The first number on the line is in the array already so the generated
                 ' numbers are saved starting with slot 1 not 0.
                 ' A number that is already in the array is generated again.
-                For int32A_Ball5 = 1 To 3
+                For int32Slot = 1 To 3
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf4 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 ' Sorting happens before display, so the balls appear in ascending order rather
@@ -368,11 +368,11 @@ Partial Public Class Lottra
                 ' The first number on the line is in the array already so the generated
                 ' numbers are saved starting with slot 1 not 0.
                 ' A number that is already in the array is generated again.
-                For int32A_Ball5 = 1 To 3
+                For int32Slot = 1 To 3
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf4 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -430,11 +430,11 @@ Partial Public Class Lottra
 
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
 
-                For int32A_Ball5 = 1 To 4
+                For int32Slot = 1 To 4
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -467,11 +467,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(4)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
 
-                For int32A_Ball5 = 1 To 4
+                For int32Slot = 1 To 4
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
                 Array.Sort(int32LottoArray)
                 'Enlarge the array for the bonus ball
@@ -517,11 +517,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(4)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
 
-                For int32A_Ball5 = 1 To 4
+                For int32Slot = 1 To 4
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
                 Array.Sort(int32LottoArray)
 
@@ -560,11 +560,11 @@ Partial Public Class Lottra
             Case int32_PA_Quinto
 
                 ReDim int32LottoArray(4)
-                For int32A_Ball5 = 0 To 4
+                For int32Slot = 0 To 4
                     ' Five digits from 0 to int32LargestOf5 - 1, repeats allowed and not sorted,
                     ' shown in draw order.
                     int32Temp = (randomNumberGenerator.Next(1, int32LargestOf5 + 1) - 1)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Threading.Thread.Sleep(300)
@@ -615,11 +615,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(5)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
 
-                For int32A_Ball5 = 1 To 5
+                For int32Slot = 1 To 5
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -655,11 +655,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(4)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
 
-                For int32A_Ball5 = 1 To 4
+                For int32Slot = 1 To 4
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf5 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -722,11 +722,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(5)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
 
-                For int32A_Ball5 = 1 To 5
+                For int32Slot = 1 To 5
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -800,11 +800,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(5)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
 
-                For int32A_Ball5 = 1 To 5
+                For int32Slot = 1 To 5
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -848,11 +848,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(5)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
 
-                For int32A_Ball5 = 1 To 5
+                For int32Slot = 1 To 5
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -897,11 +897,11 @@ Partial Public Class Lottra
                 ReDim int32LottoArray(5)
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
 
-                For int32A_Ball5 = 1 To 5
+                For int32Slot = 1 To 5
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf6 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -952,11 +952,11 @@ Partial Public Class Lottra
                 ' never ends.
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf7 + 1)
 
-                For int32A_Ball5 = 1 To 6
+                For int32Slot = 1 To 6
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf7 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)
@@ -1079,22 +1079,22 @@ Partial Public Class Lottra
 
                 ' Split each value in slots 0, 2 and 4 into two digits:
                 ' the tens digit stays in its slot and the units digit goes to the next slot.
-                For int32A_Ball5 = 0 To 4 Step 2
+                For int32Slot = 0 To 4 Step 2
 
                     ' Example: 17 becomes slot 0 = 1 and slot 1 = 7, and 5 becomes 0 and 5. The 10
                     ' to 99 branch only ever sees 10 to 59.
-                    int32ValueOfTwoStringCharacters = int32LottoArray(int32A_Ball5)
+                    int32TwoDigitValue = int32LottoArray(int32Slot)
 
-                    Select Case int32ValueOfTwoStringCharacters
+                    Select Case int32TwoDigitValue
                         Case 0 To 9
                             ' Tens digit is zero, the value becomes the units digit
-                            int32LottoArray(int32A_Ball5) = 0
-                            int32LottoArray((int32A_Ball5 + 1)) = int32ValueOfTwoStringCharacters
+                            int32LottoArray(int32Slot) = 0
+                            int32LottoArray((int32Slot + 1)) = int32TwoDigitValue
                         Case 10 To 99
                             ' Tens digit
-                            int32LottoArray(int32A_Ball5) = CType((int32ValueOfTwoStringCharacters \ 10), Int32)
+                            int32LottoArray(int32Slot) = CType((int32TwoDigitValue \ 10), Int32)
                             ' Units digit
-                            int32LottoArray((int32A_Ball5 + 1)) = CType((int32ValueOfTwoStringCharacters Mod 10), Int32)
+                            int32LottoArray((int32Slot + 1)) = CType((int32TwoDigitValue Mod 10), Int32)
 
                     End Select
 
@@ -1117,11 +1117,11 @@ Partial Public Class Lottra
                 ' ten boxes and has no pause before the first ball.
                 int32LottoArray(0) = randomNumberGenerator.Next(1, int32LargestOf10 + 1)
 
-                For int32A_Ball5 = 1 To 9
+                For int32Slot = 1 To 9
                     Do
                         int32Temp = randomNumberGenerator.Next(1, int32LargestOf10 + 1)
                     Loop While int32LottoArray.Contains(int32Temp)
-                    int32LottoArray(int32A_Ball5) = int32Temp
+                    int32LottoArray(int32Slot) = int32Temp
                 Next
 
                 Array.Sort(int32LottoArray)

@@ -81,8 +81,8 @@ Partial Public Class Lottra
         comboboxDay.SelectedItem = Date.Today.Day.ToString.PadLeft(2)
         comboboxYear.SelectedItem = Date.Today.Year.ToString
         ' Index 0 is 1900, a year of the Rat: see (year - 1900) Mod 12
-        Array.Copy(New String() {"Rat", "Ox", "Tiger", "Rabbit", "Dragon", "Snake", "Horse", "Goat", "Monkey", "Rooster", "Dog", "Pig"}, int32CZodiacNameArray, 12)
-        Array.Copy(New String() {"Aries", "Taurus", "Gemini", "Cancer", "Leo", "Virgo", "Libra", "Scorpio", "Sagittarius", "Capricorn", "Aquarius", "Pisces"}, int32LottralogyNameArray, 12)
+        Array.Copy(New String() {"Rat", "Ox", "Tiger", "Rabbit", "Dragon", "Snake", "Horse", "Goat", "Monkey", "Rooster", "Dog", "Pig"}, stringCZodiacNameArray, 12)
+        Array.Copy(New String() {"Aries", "Taurus", "Gemini", "Cancer", "Leo", "Virgo", "Libra", "Scorpio", "Sagittarius", "Capricorn", "Aquarius", "Pisces"}, stringLottralogyNameArray, 12)
         Try
             stringKeyName = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ALRORIO Software\Lottra", "keyRegName", ""))
             stringKeySerial = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ALRORIO Software\Lottra", "keySerial", ""))

@@ -156,7 +156,7 @@ Partial Public Class Lottra
         If int32LottralogySignSelector > 11 Then
             int32LottralogySignSelector = 0
         End If
-        buttonLottralogy.Text = int32LottralogyNameArray(int32LottralogySignSelector)
+        buttonLottralogy.Text = stringLottralogyNameArray(int32LottralogySignSelector)
         buttonLottralogy.ImageIndex = int32LottralogySignSelector
     End Sub
 
@@ -173,7 +173,7 @@ Partial Public Class Lottra
             int32CZodiacSignSelector = 0
         Else
             comboboxYear.Text = CStr(CInt(comboboxYear.SelectedItem) + 1)
-            buttonCZodiac.Text = stringconstCZodiacNamePrefix & int32CZodiacNameArray(int32CZodiacSignSelector)
+            buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
             buttonCZodiac.ImageIndex = int32CZodiacSignSelector
         End If
     End Sub
@@ -216,7 +216,7 @@ Partial Public Class Lottra
                 textboxLuckyNum.Visible = False
                 buttonLottralogy.Visible = True
                 buttonCZodiac.Visible = False
-                buttonLottralogy.Text = int32LottralogyNameArray(int32LottralogySignSelector)
+                buttonLottralogy.Text = stringLottralogyNameArray(int32LottralogySignSelector)
                 buttonLottralogy.ImageIndex = int32LottralogySignSelector
                 labelBirthOrYear.Text = "Year"
                 comboboxMode.BackColor = Color.LightYellow
@@ -237,7 +237,7 @@ Partial Public Class Lottra
                 comboboxYear.Visible = True
                 textboxLuckyNum.Visible = False
                 buttonLottralogy.Visible = False
-                buttonCZodiac.Text = stringconstCZodiacNamePrefix & int32CZodiacNameArray(int32CZodiacSignSelector)
+                buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
                 buttonCZodiac.ImageIndex = int32CZodiacSignSelector
                 buttonCZodiac.Visible = True
                 comboboxMode.BackColor = Color.MistyRose
@@ -290,7 +290,7 @@ Partial Public Class Lottra
     Private Sub comboboxYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboboxYear.SelectedIndexChanged
         If stringCurrentMode = "Chi Zodiac" Then
             int32CZodiacSignSelector = (CInt(comboboxYear.SelectedItem) - 1900) Mod 12
-            buttonCZodiac.Text = stringconstCZodiacNamePrefix & int32CZodiacNameArray(int32CZodiacSignSelector)
+            buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
             buttonCZodiac.ImageIndex = int32CZodiacSignSelector
             buttonGenNums.Focus()
         End If

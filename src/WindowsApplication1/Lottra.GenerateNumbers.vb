@@ -95,7 +95,7 @@ Partial Public Class Lottra
         ' 145000 * 1000 + 1735 Mod 1000 gives 145,000,735. The same rule holds in the other three
         ' seed formulas.
         intNewRnd = (intRnd15 * 1000) + intSum Mod 1000               'New Seed is for example 37,500735
-        stringCol2SavedAtGenTime = int32LottralogyNameArray(int32LottralogySignSelector).Trim & "  -"
+        stringCol2SavedAtGenTime = stringLottralogyNameArray(int32LottralogySignSelector).Trim & "  -"
       Case stringconstSpecialDate
         ' YYMMDD is at most 991231, so with a year starting with 2 the seed peaks at (991231 +
         ' 1,000,000) * 1000 + 999 = 1,991,231,999, inside Int32. A year starting with 3 or higher
@@ -105,7 +105,7 @@ Partial Public Class Lottra
       Case stringconstCZodiac
         intRnd15 = (int32CZodiacSignSelector + 1) * 100000 + intLDate
         intNewRnd = intRnd15 * 1000 + intSum Mod 1000
-        stringCol2SavedAtGenTime = int32CZodiacNameArray(int32CZodiacSignSelector).Trim & " " & comboboxYear.SelectedItem.ToString & "  -"
+        stringCol2SavedAtGenTime = stringCZodiacNameArray(int32CZodiacSignSelector).Trim & " " & comboboxYear.SelectedItem.ToString & "  -"
       Case stringconstLuckyNum
         ' Pads the lucky number on the right to nine digits and cuts anything longer, so 7 becomes
         ' 700,000,000 and 123 becomes 123,000,000. This also means 12 and 120 give the same seed.

@@ -50,7 +50,7 @@ Partial Public Class Lottra
                 textboxLuckyNum.Visible = False
                 buttonLottralogy.Visible = True
                 buttonCZodiac.Visible = False
-                buttonLottralogy.Text = int32LottralogyNameArray(int32LottralogySignSelector)
+                buttonLottralogy.Text = stringLottralogyNameArray(int32LottralogySignSelector)
                 buttonLottralogy.ImageIndex = int32LottralogySignSelector
                 comboboxMode.BackColor = Color.LightGoldenrodYellow
             Case stringconstCZodiac
@@ -66,7 +66,7 @@ Partial Public Class Lottra
                 comboboxYear.Visible = True
                 textboxLuckyNum.Visible = False
                 buttonLottralogy.Visible = False
-                buttonCZodiac.Text = stringconstCZodiacNamePrefix & int32CZodiacNameArray(int32CZodiacSignSelector)
+                buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
                 buttonCZodiac.ImageIndex = int32CZodiacSignSelector
                 buttonCZodiac.Visible = True
                 comboboxMode.BackColor = Color.MistyRose
@@ -132,7 +132,7 @@ Partial Public Class Lottra
         If stringCurrentMode = stringconstCZodiac Then
             int32CZodiacSignSelector = (CInt(comboboxYear.SelectedItem) - 1900) Mod 12
 
-            buttonCZodiac.Text = stringconstCZodiacNamePrefix & int32CZodiacNameArray(int32CZodiacSignSelector)
+            buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
             buttonCZodiac.ImageIndex = int32CZodiacSignSelector
             buttonGenNums.Focus()
         End If

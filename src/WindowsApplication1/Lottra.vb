@@ -257,8 +257,8 @@ Partial Public Class Lottra
     ''' Both name arrays hold strings and have bound 12, which gives thirteen slots each, indexes 0
     ''' to 12. Any selector used to index them must stay in that range.
     ''' </summary>
-    Public int32LottralogyNameArray(12) As String
-    Public int32CZodiacNameArray(12) As String
+    Public stringLottralogyNameArray(12) As String
+    Public stringCZodiacNameArray(12) As String
     Public stringCurrentMode As String = "Special Date"
     Public stringLuckyNum As String
     ''' <summary>
