@@ -176,7 +176,7 @@ Partial Public Class Lottra
                 ' 1000 rather than multiplied into the higher digits. Example: lucky number 7,
                 ' 45,000 days and starting seed 50,137 give 700,000,000 + 45,000,000 + 137 =
                 ' 745,000,137.
-                int32FinalSeed = CType((stringLuckyNum), Int32) + int32TimeDifInDays * 1000 + int32StartingSeed Mod 1000
+                int32FinalSeed = CType(stringLuckyNum, Int32) + int32TimeDifInDays * 1000 + int32StartingSeed Mod 1000
                 stringCol2SavedAtGenTime = "LN=" & int32LuckyNum & "  -"
         End Select
 
@@ -563,8 +563,7 @@ Partial Public Class Lottra
                 For int32Slot = 0 To 4
                     ' Five digits from 0 to int32LargestOf5 - 1, repeats allowed and not sorted,
                     ' shown in draw order.
-                    int32Temp = (randomNumberGenerator.Next(1, int32LargestOf5 + 1) - 1)
-                    int32LottoArray(int32Slot) = int32Temp
+                    int32LottoArray(int32Slot) = (randomNumberGenerator.Next(1, int32LargestOf5 + 1) - 1)
                 Next
 
                 Threading.Thread.Sleep(300)
@@ -1089,12 +1088,12 @@ Partial Public Class Lottra
                         Case 0 To 9
                             ' Tens digit is zero, the value becomes the units digit
                             int32LottoArray(int32Slot) = 0
-                            int32LottoArray((int32Slot + 1)) = int32TwoDigitValue
+                            int32LottoArray(int32Slot + 1) = int32TwoDigitValue
                         Case 10 To 99
                             ' Tens digit
-                            int32LottoArray(int32Slot) = CType((int32TwoDigitValue \ 10), Int32)
+                            int32LottoArray(int32Slot) = int32TwoDigitValue \ 10
                             ' Units digit
-                            int32LottoArray((int32Slot + 1)) = CType((int32TwoDigitValue Mod 10), Int32)
+                            int32LottoArray(int32Slot + 1) = int32TwoDigitValue Mod 10
 
                     End Select
 

@@ -264,16 +264,16 @@ Partial Public Class Lottra
             Select Case int32LottoArray(int1 - y1)
                 Case 201, 202, 203, 204
                     int32LottoArray(int1 - y1) = int32LottoArray(int1 - y1) - 200
-                    arrayPrint(x1, int1) = stringJQKA.Substring(int32LottoArray(int1 - y1) - 1, 1).ToString
+                    arrayPrint(x1, int1) = stringJQKA.Substring(int32LottoArray(int1 - y1) - 1, 1)
                 Case 301, 302, 303, 304
                     int32LottoArray(int1 - y1) = int32LottoArray(int1 - y1) - 300
-                    arrayPrint(x1, int1) = stringDCHS.Substring(int32LottoArray(int1 - y1) - 1, 1).ToString
+                    arrayPrint(x1, int1) = stringDCHS.Substring(int32LottoArray(int1 - y1) - 1, 1)
                 Case 401, 402, 403, 404, 405, 406
                     int32LottoArray(int1 - y1) = int32LottoArray(int1 - y1) - 400
-                    arrayPrint(x1, int1) = stringROYGBP.Substring(int32LottoArray(int1 - y1) - 1, 1).ToString
+                    arrayPrint(x1, int1) = stringROYGBP.Substring(int32LottoArray(int1 - y1) - 1, 1)
                 Case 501, 502
                     int32LottoArray(int1 - y1) = int32LottoArray(int1 - y1) - 500
-                    arrayPrint(x1, int1) = stringHeadsTails.Substring(int32LottoArray(int1 - y1) - 1, 1).ToString
+                    arrayPrint(x1, int1) = stringHeadsTails.Substring(int32LottoArray(int1 - y1) - 1, 1)
                 Case Else
                     arrayPrint(x1, int1) = int32LottoArray(int1 - y1).ToString
             End Select
