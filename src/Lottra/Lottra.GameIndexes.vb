@@ -202,7 +202,7 @@ Partial Public Class Lottra
 
     Public arrayPrint(99, 13) As String 'One hundred records (0 to 99) and fourteen fields (0 to 13)
 
-    Public int32LottoArray(9) As Integer ' Holds single drawing numbers for 6,10 line printout
+    Public int32LottoArray(int32ArrayUpperBound) As Integer ' Holds single drawing numbers for 6,10 line printout
 
     ''' <summary>
     ''' InitializeComponent creates and wires the WithEvents controls. Nothing that touches the

@@ -90,8 +90,8 @@ Partial Public Class Lottra
         '*****************************************************************************************************
         '**  Step 3)
         '**  Working With TimeDifInDays
-        'Take the difference in days between January 1, 1900 and the current day.
-        dateStart = New DateTime(599265216000000000)   '   January 1, 1900
+        'Take the difference in days between December 31, 1899 and the current day.
+        dateStart = #12/31/1899#
         ' Both dates fall at midnight, so TotalDays is a whole number. int32TimeDifInDays
         ' therefore holds whole days since the start date.
         tspResultOfTwoDates = DateTime.Today - dateStart
@@ -136,7 +136,7 @@ Partial Public Class Lottra
         'Final seed for the current mode
         Select Case stringCurrentMode
             ' A mode matching none of these cases leaves int32FinalSeed at 0.
-            Case "Lottralogy"
+            Case stringconstLottralogy
                 ' Mod binds tighter than + and *, so only int32StartingSeed is cut down, to its
                 ' last three digits, and the sign and day count fill the digits above them.
                 ' Example: selector 2, 45,000 days and starting seed 50,137 give (300,000 +
@@ -148,7 +148,7 @@ Partial Public Class Lottra
                 ' bounds.
                 stringCol2SavedAtGenTime = stringLottralogyNameArray(int32LottralogySignSelector).Trim + "  -"
 
-            Case "Spec. Date"
+            Case stringconstSpecialDate
                 ' Spec. Date uses no day count. The same chosen date, game and machine therefore
                 ' always give the same seed, unless booleanMultipleNumbersPerDay is set. Example:
                 ' first year digit 2 and YYMMDD 991231 give (991,231 + 1,000,000) * 1000 =
@@ -159,14 +159,14 @@ Partial Public Class Lottra
                         stringSpecialMonth & "/" & stringSpecialDay _
                         & "/" & comboboxYear.Text & "  -"
 
-            Case "Chi Zodiac"
+            Case stringconstCZodiac
                 ' This is the same layout as Lottralogy with the Chinese zodiac selector, and the
                 ' same limit on the selector applies.
                 int32FinalSeed = ((int32CZodiacSignSelector + 1) * 100000 + int32TimeDifInDays) * 1000 + int32StartingSeed Mod 1000
                 stringCol2SavedAtGenTime = stringCZodiacNameArray(int32CZodiacSignSelector).Trim + " " _
                         & comboboxYear.SelectedItem.ToString + "  -"
 
-            Case "Lucky Num"
+            Case stringconstLuckyNum
 
                 ' Right-padding with zeros and cutting to nine characters keeps the value below
                 ' 1,000,000,000. 7 becomes 700000000, 123 becomes 123000000, and a ten-digit
@@ -195,8 +195,8 @@ Partial Public Class Lottra
         randomNumberGenerator = New Random(int32FinalSeed)
 
         ' Reset the array based on the maximum number of balls per game, currently 10
-        ReDim int32LottoArray(9)
-        Array.Clear(int32LottoArray, 0, 10)
+        ReDim int32LottoArray(int32ArrayUpperBound)
+        Array.Clear(int32LottoArray, 0, int32TotalNumOfBalls)
 
         'Clear the numbers displayed before the new numbers are generated
         subClearAllLotteryNumbers()
@@ -1179,7 +1179,7 @@ Partial Public Class Lottra
         If booLicensed Then
             ' Save is enabled only while fewer than 20 lines are saved. At 20 or more, the button
             ' keeps whatever state it had.
-            If int32NumOfSavedLines < 20 Then
+            If int32NumOfSavedLines < int32MaxLinesPerPage Then
                 buttonSave.Enabled = True
             End If
             buttonPrint.Enabled = True

@@ -182,7 +182,7 @@ Partial Public Class Lottra
         ' This sub changes all of the controls in the window based on the currently selected mode. 
 
         Select Case stringCurrentMode
-            Case "Spec. Date"
+            Case stringconstSpecialDate
                 '********************************************************************************
                 labelMonth.Visible = True
                 labelDay.Visible = True
@@ -201,7 +201,7 @@ Partial Public Class Lottra
                 comboboxMode.BackColor = Color.LightCyan
                 comboboxYear.BackColor = Color.LightCyan
                 '********************************************************************************
-            Case "Lottralogy"
+            Case stringconstLottralogy
                 '********************************************************************************
                 labelMonth.Visible = False
                 labelDay.Visible = False
@@ -221,7 +221,7 @@ Partial Public Class Lottra
                 labelBirthOrYear.Text = "Year"
                 comboboxMode.BackColor = Color.LightYellow
                 '********************************************************************************
-            Case "Chi Zodiac"
+            Case stringconstCZodiac
                 '********************************************************************************
                 int32CZodiacSignSelector = (CInt(comboboxYear.SelectedItem) - 1900) Mod 12
                 labelMonth.Visible = False
@@ -243,7 +243,7 @@ Partial Public Class Lottra
                 comboboxMode.BackColor = Color.MistyRose
                 comboboxYear.BackColor = Color.MistyRose
                 '********************************************************************************
-            Case "Lucky Num"
+            Case stringconstLuckyNum
                 '********************************************************************************
                 labelMonth.Visible = False
                 labelDay.Visible = False
@@ -267,10 +267,10 @@ Partial Public Class Lottra
         If stringCurrentMode = CStr(comboboxMode.SelectedItem) Then Exit Sub
         stringCurrentMode = CStr(comboboxMode.SelectedItem)
         subChangeMode()
-        If stringCurrentMode = "Lottralogy" Then buttonLottralogy.Focus()
-        If stringCurrentMode = "Spec. Date" Then comboboxMonth.Focus()
-        If stringCurrentMode = "Chi Zodiac" Then comboboxYear.Focus()
-        If stringCurrentMode = "Lucky Num" Then textboxLuckyNum.Focus()
+        If stringCurrentMode = stringconstLottralogy Then buttonLottralogy.Focus()
+        If stringCurrentMode = stringconstSpecialDate Then comboboxMonth.Focus()
+        If stringCurrentMode = stringconstCZodiac Then comboboxYear.Focus()
+        If stringCurrentMode = stringconstLuckyNum Then textboxLuckyNum.Focus()
     End Sub
 
     '-----------------------------------------------------------------------------------------------------------------------------
@@ -288,7 +288,7 @@ Partial Public Class Lottra
 
 
     Private Sub comboboxYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboboxYear.SelectedIndexChanged
-        If stringCurrentMode = "Chi Zodiac" Then
+        If stringCurrentMode = stringconstCZodiac Then
             int32CZodiacSignSelector = (CInt(comboboxYear.SelectedItem) - 1900) Mod 12
             buttonCZodiac.Text = stringconstCZodiacNamePrefix & stringCZodiacNameArray(int32CZodiacSignSelector)
             buttonCZodiac.ImageIndex = int32CZodiacSignSelector
