@@ -774,7 +774,7 @@ Partial Public Class Lottra
 
                 ' Index 1 gives "R" and 6 gives "P". A value above 6 makes Substring throw, so
                 ' int32LargestOf1 must not exceed 6 for this game.
-                textboxBall8.Text = "ROYGBP".Substring(int32LottoArray(6) - 1, 1).ToString
+                textboxBall8.Text = stringROYGBP.Substring(int32LottoArray(6) - 1, 1)
 
                 textboxBall8.Refresh()
                 subPlayWaveSound()
@@ -928,7 +928,7 @@ Partial Public Class Lottra
                 textboxBall7.Text = int32LottoArray(5).ToString.PadLeft(2)
                 textboxBall7.Refresh()
                 subPlayWaveSound()
-                textboxBall8.Text = "HT".Substring(int32LottoArray(6) - 1, 1).ToString
+                textboxBall8.Text = stringHeadsTails.Substring(int32LottoArray(6) - 1, 1)
                 textboxBall8.Refresh()
                 subPlayWaveSound()
 
